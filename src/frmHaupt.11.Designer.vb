@@ -1,0 +1,54 @@
+Partial Class frmHaupt
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents RadioButton15 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton16 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton17 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label136 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents tabBiDi As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents chkSOBiDiAccQuery As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSOBiDiCutout As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSOBiDiIdNotify As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox16 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox17 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label135 As System.Windows.Forms.Label
+    Friend WithEvents Label134 As System.Windows.Forms.Label
+    Friend WithEvents Label132 As System.Windows.Forms.Label
+    Friend WithEvents numSOExtendetResets As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numExtendetProgramCommands As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numPoMWiederholung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chkSOExerneAbschaltungErlaubt As System.Windows.Forms.CheckBox
+    Friend WithEvents numSOTotzeitAbschaltung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numAbschaltzeitProgrammiergleis As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numAbschaltzeitHauptgleis As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numSOS88AnzahlStrang3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numSOS88AnzahlStrang2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numSOS88AnzahlStrang1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numAnzahlWeichenrückmelder As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numSOOffsetWeichenrückmeldung As System.Windows.Forms.NumericUpDown
+    Friend WithEvents numSOS88Timing As System.Windows.Forms.NumericUpDown
+    Friend WithEvents txtSOSerienNummer As System.Windows.Forms.TextBox
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents tabDirekt As System.Windows.Forms.TabPage
+    Friend WithEvents chkEinzelSOSchreibenBit0 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEinzelSOSchreibenBit1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEinzelSOSchreibenBit2 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEinzelSOLesenBit5 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEinzelSOSchreibenBit3 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtEinzelSOLesen As System.Windows.Forms.TextBox
+    Friend WithEvents chkEinzelSOSchreibenBit4 As System.Windows.Forms.CheckBox
+End Class
