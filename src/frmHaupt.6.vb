@@ -80,7 +80,7 @@ Partial Public Class frmHaupt
     ''' <summary>
     ''' Only the listed CV numbers get a caption; any other address clears the label.
     ''' </summary>
-    Private Sub nudDecoderAdresse_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub nudDecoderAdresse_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles nudDecoderAdresse.ValueChanged
 
         If Me.nudDecoderAdresse.Value = 1 Then
 
@@ -157,7 +157,7 @@ Partial Public Class frmHaupt
 
     End Sub
 
-    Private Sub nudDecoderWert_ValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub nudDecoderWert_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles nudDecoderWert.ValueChanged
 
         LokProgrammDezimalToBinaer(nudDecoderWert.Value.ToString)
 

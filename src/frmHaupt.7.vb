@@ -319,7 +319,7 @@ Partial Public Class frmHaupt
         CmdFormBasisadresseSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub btnStartspannungLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStartspannungLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartspannungLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -349,7 +349,7 @@ Partial Public Class frmHaupt
         CmdFormMittelSpannungLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnStartspannungSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStartspannungSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStartspannungSchreiben.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -359,7 +359,7 @@ Partial Public Class frmHaupt
         CmdFormStartspannungSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub btnBeschleunigungLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBeschleunigungLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBeschleunigungLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -369,7 +369,7 @@ Partial Public Class frmHaupt
         CmdFormBeschleunigungLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnBeschleunigungSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBeschleunigungSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBeschleunigungSchreiben.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -379,7 +379,7 @@ Partial Public Class frmHaupt
         CmdFormBeschleunigungSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub btnBremsenLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBremsenLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBremsenLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -389,7 +389,7 @@ Partial Public Class frmHaupt
         CmdFormBremsenLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnBremsenSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBremsenSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBremsenSchreiben.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -399,7 +399,7 @@ Partial Public Class frmHaupt
         CmdFormBremsenSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub btnMaximalspannungLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMaximalspannungLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMaximalspannungLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -409,7 +409,7 @@ Partial Public Class frmHaupt
         CmdFormMaximalSpannungLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnMaximalspannungSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMaximalspannungSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMaximalspannungSchreiben.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -439,7 +439,7 @@ Partial Public Class frmHaupt
         CmdFormConfigDatenSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub btnKPLastLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKPLastLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKPLastLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -449,7 +449,7 @@ Partial Public Class frmHaupt
         CmdFormKPLastLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnKPLastSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKPLastSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKPLastSchreiben.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -459,7 +459,7 @@ Partial Public Class frmHaupt
         CmdFormKPLastSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub btnKILastLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKILastLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKILastLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -469,7 +469,7 @@ Partial Public Class frmHaupt
         CmdFormKILastLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnKILastSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKILastSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKILastSchreiben.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -479,7 +479,7 @@ Partial Public Class frmHaupt
         CmdFormKILastSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub btnKDLastLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKDLastLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKDLastLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -489,7 +489,7 @@ Partial Public Class frmHaupt
         CmdFormKDLastLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnKDLastSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnKDLastSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKDLastSchreiben.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -499,7 +499,7 @@ Partial Public Class frmHaupt
         CmdFormKDLastSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub btnVersionLokdecoderLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnVersionLokdecoderLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVersionLokdecoderLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -509,7 +509,7 @@ Partial Public Class frmHaupt
         CmdFormVersionLokdecoderLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnHerstellerLokdecoderLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnHerstellerLokdecoderLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHerstellerLokdecoderLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -532,7 +532,7 @@ Partial Public Class frmHaupt
         CmdFormLokdecoderWerksreset()
         LokProgrammEnd()
     End Sub
-    Private Sub btnDecoderWertLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDecoderWertLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecoderWertLesen.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -542,7 +542,7 @@ Partial Public Class frmHaupt
         CmdDecoderWertLesen()
         LokProgrammEnd()
     End Sub
-    Private Sub btnDecoderWertSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDecoderWertSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDecoderWertSchreiben.Click
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -552,30 +552,30 @@ Partial Public Class frmHaupt
         CmdDecoderWertSchreiben()
         LokProgrammEnd()
     End Sub
-    Private Sub cbDecoderWert0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbDecoderWert0_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDecoderWert0.CheckedChanged
         ' Each bit box recomputes the decimal value from all boxes, rather than adjusting only for
         ' its own bit.
         LokProgrammBinaerToDezimal()
     End Sub
-    Private Sub cbDecoderWert1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbDecoderWert1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDecoderWert1.CheckedChanged
         LokProgrammBinaerToDezimal()
     End Sub
-    Private Sub cbDecoderWert2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbDecoderWert2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDecoderWert2.CheckedChanged
         LokProgrammBinaerToDezimal()
     End Sub
-    Private Sub cbDecoderWert3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbDecoderWert3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDecoderWert3.CheckedChanged
         LokProgrammBinaerToDezimal()
     End Sub
-    Private Sub cbDecoderWert4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbDecoderWert4_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDecoderWert4.CheckedChanged
         LokProgrammBinaerToDezimal()
     End Sub
-    Private Sub cbDecoderWert5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbDecoderWert5_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDecoderWert5.CheckedChanged
         LokProgrammBinaerToDezimal()
     End Sub
-    Private Sub cbDecoderWert6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbDecoderWert6_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDecoderWert6.CheckedChanged
         LokProgrammBinaerToDezimal()
     End Sub
-    Private Sub cbDecoderWert7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbDecoderWert7_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDecoderWert7.CheckedChanged
         LokProgrammBinaerToDezimal()
     End Sub
     Private Sub btnFSAlleLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFSAlleLesen.Click
@@ -712,7 +712,7 @@ Partial Public Class frmHaupt
     ''' Closes the port and marks it closed before the bootloader form is shown, so the port is no
     ''' longer held by this form.
     ''' </summary>
-    Private Sub tsmUpdateFirmwarePrireNor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsmUpdateFirmwarePrireNor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmUpdateFirmwarePrireNor.Click
         On Error Resume Next
 
         If Port.IsOpen = True Then
@@ -741,24 +741,24 @@ Partial Public Class frmHaupt
         Info.UseShellExecute = False
         ReleaseNotesProcess = Process.Start(Info)
     End Sub
-    Private Sub tsmInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsmInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmInfo.Click
         frmInfo.Show()
     End Sub
     Private Sub OptionenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionenToolStripMenuItem.Click
         frmOptionen.Show()
     End Sub
-    Private Sub tsmLizenz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tsmLizenz_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmLizenz.Click
         frmLizenzInfo.Show()
     End Sub
-    Private Sub btnDatenSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDatenSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDatenSchreiben.Click
         DatenbankSenden()
     End Sub
-    Private Sub btnSenden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSenden_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSenden.Click
         TextSenden = txtSenden.Text
         Protokoll = "P50Xa"
         Senden()
     End Sub
-    Private Sub btnSendenXb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSendenXb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendenXb.Click
         ' TextSenden is not set here, so this send uses whatever text was last stored in it.
         Protokoll = "P50Xb"
         Senden()
@@ -779,21 +779,24 @@ Partial Public Class frmHaupt
             btnZyklS88_Lesen.BackColor = Color.Transparent
         End If
     End Sub
-    Private Sub btnTestGO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTestGO_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestGO.Click
         myBefehle.CmdGo()
+        myBefehle.CmdStatusabfrage()
     End Sub
-    Private Sub btnTestHalt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTestHalt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestHalt.Click
         myBefehle.CmdHalt()
+        myBefehle.CmdStatusabfrage()
     End Sub
-    Private Sub btnTestStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTestStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestStop.Click
         myBefehle.CmdStop()
+        myBefehle.CmdStatusabfrage()
     End Sub
-    Private Sub btnMultiMouse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnMultiMouse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMultiMouse.Click
         ' MsgBox is modal, so the command is sent only after the user has pressed OK.
         MsgBox("Bitte multiMAUS ® auf Empfangen stellen!", MsgBoxStyle.OkOnly, "Achtung")
         myBefehle.CmdMultimouse()
     End Sub
-    Private Sub btnDatenLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnDatenLöschen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDatenLöschen.Click
         Dim ans As DialogResult
 
         ' The database is cleared only after an explicit Yes. No, or closing the dialog, sends
@@ -803,24 +806,24 @@ Partial Public Class frmHaupt
             myBefehle.CmdLocClear()
         End If
     End Sub
-    Private Sub btnDatenLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CmdDBLesen()
+    Private Sub btnDatenLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDatenLesen.Click
+        myBefehle.CmdDBLesen()
     End Sub
-    Private Sub btnEinzellSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        CmdEinzellSchreiben()
+    Private Sub btnEinzellSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEinzellSchreiben.Click
+        myBefehle.CmdEinzellSchreiben()
     End Sub
-    Private Sub tkbTestSpeed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tkbTestSpeed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tkbTestSpeed.ValueChanged
         ' Setting the number field raises its handler, which writes the same value back. The bar
         ' does not change, so the exchange stops there. TestSpeedGeändert is set here but not in
         ' the number field's handler.
         nudTestSpeed.Value = tkbTestSpeed.Value
         TestSpeedGeändert = True
     End Sub
-    Private Sub nudTestSpeed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub nudTestSpeed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudTestSpeed.ValueChanged
         ' CInt rounds a fractional value to the nearest even integer; for example, 2.5 gives 2.
         tkbTestSpeed.Value = CInt(nudTestSpeed.Value)
     End Sub
-    Private Sub btnTestWeichenrichtung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnTestWeichenrichtung_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestWeichenrichtung.Click
         ' The direction is held as the string "0" or "1" and is flipped before sending, so each
         ' click sends the new direction.
         If ReglerWeicheRichtung = "0" Then
@@ -833,13 +836,13 @@ Partial Public Class frmHaupt
 
         myBefehle.CmdWeiche(nudTestWeichenadresse.Value.ToString, ReglerWeicheRichtung, nudTestWeichenStatus.Value.ToString)
     End Sub
-    Private Sub btnReglerHalt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReglerHalt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReglerHalt.Click
         ' Both controls are set to 1 directly before ReglerSenden sends the speed.
         tkbTestSpeed.Value = 1
         nudTestSpeed.Value = 1
         ReglerSenden()
     End Sub
-    Private Sub btnReglerF1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReglerF1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReglerF1.Click
         ' The button colour is the on/off state. Transparent means off, any other colour counts as
         ' on, and the next click then turns it off.
         If btnReglerF1.BackColor = Color.Transparent Then
@@ -855,7 +858,7 @@ Partial Public Class frmHaupt
         myBefehle.CmdFunktionen(nudTestLok.Value.ToString, LokFunktion1, LokFunktion2, LokFunktion3, LokFunktion4, "0", "0", "0", "0")
 
     End Sub
-    Private Sub btnReglerF2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReglerF2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReglerF2.Click
         If btnReglerF2.BackColor = Color.Transparent Then
             btnReglerF2.BackColor = Color.PaleGreen
             LokFunktion2 = "1"
@@ -866,7 +869,7 @@ Partial Public Class frmHaupt
 
         myBefehle.CmdFunktionen(nudTestLok.Value.ToString, LokFunktion1, LokFunktion2, LokFunktion3, LokFunktion4, "0", "0", "0", "0")
     End Sub
-    Private Sub btnReglerF3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnReglerF3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReglerF3.Click
         If btnReglerF3.BackColor = Color.Transparent Then
             btnReglerF3.BackColor = Color.PaleGreen
             LokFunktion3 = "1"

@@ -184,12 +184,12 @@ Partial Public Class frmHaupt
     ''' <summary>
     ''' Without a Handles clause, this method runs only if it is attached with AddHandler.
     ''' </summary>
-    Private Sub panSOGeschwindigkeitsbefehleWiederholung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOGeschwindigkeitsbefehleWiederholung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOGeschwindigkeitsbefehleWiederholung.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("21", False)
     End Sub
 	
-    Private Sub panSOFunktionsbefehleWiederholung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOFunktionsbefehleWiederholung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOFunktionsbefehleWiederholung.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("22", False)
     End Sub
@@ -202,7 +202,7 @@ Partial Public Class frmHaupt
         Call BitMusterSchreiben("2", True)
     End Sub
 	
-    Private Sub panSOS88Timing_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOS88Timing_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOS88Timing.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("30", False)
     End Sub
@@ -217,62 +217,62 @@ Partial Public Class frmHaupt
         Call BitMusterSchreiben("7", True)
     End Sub
 	
-    Private Sub panSOOffsetWeichenrückmeldung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOOffsetWeichenrückmeldung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOOffsetWeichenrückmeldung.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("16", False)
     End Sub
 	
-    Private Sub panAnzahlWeichenrückmelder_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panAnzahlWeichenrückmelder_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panAnzahlWeichenrückmelder.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("31", False)
     End Sub
 	
-    Private Sub panSOS88AnzahlStrang1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOS88AnzahlStrang1_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOS88AnzahlStrang1.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("9", False)
     End Sub
 	
-    Private Sub panSOS88AnzahlStrang2_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOS88AnzahlStrang2_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOS88AnzahlStrang2.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("10", False)
     End Sub
 	
-    Private Sub panSOS88AnzahlStrang3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOS88AnzahlStrang3_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOS88AnzahlStrang3.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("11", False)
     End Sub
 	
-    Private Sub panSummenAnzahlDerMeldebits_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSummenAnzahlDerMeldebits_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSummenAnzahlDerMeldebits.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("32", False)
     End Sub
 	
-    Private Sub panSOExtendetResets_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOExtendetResets_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOExtendetResets.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("18", False)
     End Sub
 	
-    Private Sub panExtendetProgramCommands_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panExtendetProgramCommands_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panExtendetProgramCommands.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("19", False)
     End Sub
 	
-    Private Sub panPoMWiederholung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panPoMWiederholung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panPoMWiederholung.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("20", False)
     End Sub
 	
-    Private Sub panAbschaltzeitHauptgleis_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panAbschaltzeitHauptgleis_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panAbschaltzeitHauptgleis.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("34", False)
     End Sub
 	
-    Private Sub panAbschaltzeitProgrammiergleis_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panAbschaltzeitProgrammiergleis_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panAbschaltzeitProgrammiergleis.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("35", False)
     End Sub
 	
-    Private Sub panSOTotzeitAbschaltung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOTotzeitAbschaltung_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOTotzeitAbschaltung.MouseMove
         ' This handler has no On Error Resume Next, so an error raised in BitMusterSchreiben here
         ' is passed to the caller.
         Call BitMusterSchreiben("37", False)
@@ -298,7 +298,7 @@ Partial Public Class frmHaupt
         Call BitMusterSchreiben("25", True)
     End Sub
 	
-    Private Sub numSOCTSUsage_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub numSOCTSUsage_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSOCTSUsage.ValueChanged
         ' Option Strict Off converts the Decimal to a string here, giving the same decimal text as
         ' the other handlers.
         SOBefehl(6) = numSOCTSUsage.Value
@@ -313,7 +313,7 @@ Partial Public Class frmHaupt
         Call BitMusterSchreiben("6", False)
     End Sub
 	
-    Private Sub panSOCTSUsage_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub panSOCTSUsage_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles panSOCTSUsage.MouseMove
         Call BitMusterSchreiben("6", False)
     End Sub
 	
