@@ -18,10 +18,10 @@ pkill -f "socat .*ttyUSB0" 2>/dev/null || true
 pkill -f "ttyUSB0-holder" 2>/dev/null || true
 sleep 0.3
 if [ "$1" = "bootloader" ]; then args="bootloader ${2:-m644p}"; else args="$here/s88.txt"; fi
-socat PTY,link=/dev/ttyUSB0,raw,echo=0 EXEC:"mono $here/station/bin/Debug/Station.exe $args" 2>>"$here/station.log" &
+socat PTY,link=/dev/ttyUSB0,raw,echo=0 EXEC:"mono $here/station/bin/Debug/Station.exe $args" >/dev/null 2>>"$here/station.log" &
 for i in $(seq 50); do [ -e /dev/ttyUSB0 ] && break; sleep 0.1; done
 # Holds the line open, so that socat does not end when galvoMex closes the port.
-bash -c 'exec -a ttyUSB0-holder sleep infinity' 3<>/dev/ttyUSB0 &
+bash -c 'exec -a ttyUSB0-holder sleep infinity' 3<>/dev/ttyUSB0 >/dev/null 2>&1 &
 [ "$mode" = "station" ] && exit 0
 
 [ -f "$root/src/bin/Debug/galvoMex.exe" ] || dotnet build -nologo -v q "$root/src/galvoMex.vbproj" >/dev/null

@@ -10,7 +10,9 @@
 '     XGO, XSTOP, XHALT        -> "Ok"
 '     XL a s l d f1 f2 f3 f4   -> "Ok"  (loco a: speed s, light l, direction d (1 = forward), F1-F4)
 '     XF a f1 .. f8            -> "Ok"  (functions F1-F8 of loco a)
+'     XL a                     -> "Lok a: Fahrstufe s, Licht l, Richtung d, F1-F8 ffffffff"
 '     XT a r s                 -> "Ok"  (turnout a: direction r, status s)
+'     XT a                     -> "Weiche a: Richtung r, Status s"
 '     XLOCADD a st fmt name    -> "Ok"  (a record of the loco database; a used address is replaced)
 '     XLOCCLEAR                -> "Ok"  (database emptied)
 '     XLOCDUMP                 -> one line a record: "a, st, fmt, name"
@@ -39,7 +41,7 @@ Module Station
 
     Private Zustand As String = "STOP"
     Private PT As Integer = 0
-    Private Loks As New Dictionary(Of Integer, String)
+    Private Loks As New Dictionary(Of Integer, String())
     Private Weichen As New Dictionary(Of Integer, String)
     Private Datenbank As New SortedDictionary(Of Integer, String)
     Private SO As New Dictionary(Of Integer, Integer)
@@ -114,14 +116,17 @@ Module Station
                 Case "XGO", "XSTOP", "XHALT"
                     Zustand = t(0).Substring(1).ToUpper
                     Return "Ok"
-                Case "XL"
-                    Loks(Zahl(1)) = "Fahrstufe " & t(2) & ", Licht " & t(3) & ", Richtung " & t(4) & ", F1-F4 " & t(5) & t(6) & t(7) & t(8)
-                    Log("Lok " & t(1) & ": " & Loks(Zahl(1)))
-                    Return "Ok"
-                Case "XF"
-                    Log("Lok " & t(1) & ": F1-F8 " & String.Join("", t, 2, 8))
+                Case "XL", "XF"
+                    If Not Loks.ContainsKey(Zahl(1)) Then Loks(Zahl(1)) = New String() {"0", "0", "1", "0", "0", "0", "0", "0", "0", "0", "0"}
+                    Dim Lok() As String = Loks(Zahl(1))
+                    If t(0).ToUpper = "XL" And t.Length >= 9 Then Array.Copy(t, 2, Lok, 0, 7)
+                    If t(0).ToUpper = "XF" And t.Length >= 10 Then Array.Copy(t, 2, Lok, 3, 8)
+                    Dim LokZustand As String = "Lok " & t(1) & ": Fahrstufe " & Lok(0) & ", Licht " & Lok(1) & ", Richtung " & Lok(2) & ", F1-F8 " & String.Join("", Lok, 3, 8)
+                    If t.Length = 2 Then Return LokZustand
+                    Log(LokZustand)
                     Return "Ok"
                 Case "XT"
+                    If t.Length = 2 Then Return "Weiche " & t(1) & ": " & If(Weichen.ContainsKey(Zahl(1)), Weichen(Zahl(1)), "unbekannt")
                     Weichen(Zahl(1)) = "Richtung " & t(2) & ", Status " & t(3)
                     Log("Weiche " & t(1) & ": " & Weichen(Zahl(1)))
                     Return "Ok"
