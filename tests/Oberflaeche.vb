@@ -69,23 +69,35 @@ Public Module Oberflaeche
         Return f
     End Function
 
-    ''' <summary>Clicks a button of the next dialog (frmProgrammierfehler, a message box) that opens.</summary>
-    Public Sub DialogBeantworten(ByVal Knopf As String)
+    ''' <summary>Runs Bedienung on the next modal dialog (frmNeuerDatensatz, a message box, ...) that opens.</summary>
+    Public Sub DialogBedienen(ByVal Bedienung As Action(Of Form))
         Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                For Each d As Form In Application.OpenForms
-                                   If d.Modal Then
-                                       For Each b As Control In AlleSteuerelemente(d)
-                                           If TypeOf b Is Button AndAlso (b.Text = Knopf OrElse b.Name = Knopf) Then
-                                               t.Stop()
-                                               CType(b, Button).PerformClick()
-                                               Exit Sub
-                                           End If
-                                       Next
+                                   If d.Modal AndAlso d.Visible Then
+                                       t.Stop()
+                                       Bedienung(d)
+                                       Exit Sub
                                    End If
                                Next
                            End Sub
         t.Start()
+    End Sub
+
+    ''' <summary>Clicks the button of a dialog whose text, name or DialogResult is Knopf.</summary>
+    Public Sub Klicken(ByVal d As Form, ByVal Knopf As String)
+        For Each b As Control In AlleSteuerelemente(d)
+            If TypeOf b Is Button AndAlso (b.Text = Knopf OrElse b.Name = Knopf OrElse CType(b, Button).DialogResult.ToString = Knopf) Then
+                CType(b, Button).PerformClick()
+                Exit Sub
+            End If
+        Next
+        Throw New InvalidOperationException("Kein Knopf " & Knopf & " in " & d.Text)
+    End Sub
+
+    ''' <summary>Answers the next dialog by clicking one of its buttons.</summary>
+    Public Sub DialogBeantworten(ByVal Knopf As String)
+        DialogBedienen(Sub(d) Klicken(d, Knopf))
     End Sub
 
     Private Iterator Function AlleSteuerelemente(ByVal c As Control) As IEnumerable(Of Control)
