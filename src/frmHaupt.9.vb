@@ -316,7 +316,11 @@ Fehler:
                     If Fehler Then LabelErgebnisDecoderReset.Text = ErsteZeile Else LabelErgebnisDecoderReset.Text = "Reset ausgeführt"
                     LabelErgebnisDecoderReset.Visible = True
                 End If
-                If Fehler Then ProgrammierFehler(ErsteZeile)
+                If Programmierindex = 501 Or Programmierindex = 502 Then
+                    LokProgrammSchreibenErgebnis()
+                ElseIf Fehler Then
+                    ProgrammierFehler(ErsteZeile)
+                End If
                 Programmierindex = 0
             Case "XSO"
                 If SOBefehlDireckt And Fehler Then txtEinzelSOLesen.Text = ErsteZeile

@@ -66,6 +66,7 @@ Public Module Oberflaeche
             f.tsmVerbinden.PerformClick()
         End If
         Leerlauf()
+        f.TabControl1.SelectedIndex = 0
         Return f
     End Function
 
