@@ -157,11 +157,9 @@ Partial Public Class frmHaupt
     End Sub
 
     Private Sub btnSOAllesLesen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSOAllesLesen.Click
-        SOLesenAktiv = True
         For Each SO As Integer In SOListe
             myBefehle.CmdSOLesen(SO.ToString)
         Next
-        SOLesenAktiv = False
     End Sub
 
     Private Sub btnSOAllesSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSOAllesSchreiben.Click
@@ -172,7 +170,18 @@ Partial Public Class frmHaupt
 
     Private Sub tsmKonfigurationSpeichern_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmKonfigurationSpeichern.Click
         Dim Dateiname As String = DateiWählen(New SaveFileDialog, "Konfiguration (*.txt)|*.txt")
-        If Dateiname = "" Then Exit Sub
+        If Dateiname <> "" Then KonfigurationSpeichern(Dateiname)
+    End Sub
+
+    Private Sub tsmKonfigurationÖffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmKonfigurationÖffnen.Click
+        Dim Dateiname As String = DateiWählen(New OpenFileDialog, "Konfiguration (*.txt)|*.txt")
+        If Dateiname <> "" Then KonfigurationÖffnen(Dateiname)
+    End Sub
+
+    ''' <summary>
+    ''' Schreibt die SO- Werte des Programms in eine Datei, eine Zeile "SO=Wert" je SO.
+    ''' </summary>
+    Sub KonfigurationSpeichern(ByVal Dateiname As String)
         Using Datei As New IO.StreamWriter(Dateiname)
             For Each SO As Integer In SOListe
                 Datei.WriteLine(SO.ToString & "=" & SOBefehl(SO))
@@ -180,9 +189,10 @@ Partial Public Class frmHaupt
         End Using
     End Sub
 
-    Private Sub tsmKonfigurationÖffnen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmKonfigurationÖffnen.Click
-        Dim Dateiname As String = DateiWählen(New OpenFileDialog, "Konfiguration (*.txt)|*.txt")
-        If Dateiname = "" Then Exit Sub
+    ''' <summary>
+    ''' Liest die SO- Werte aus der Datei in SOBefehl und die Felder (nicht in die Zentrale).
+    ''' </summary>
+    Sub KonfigurationÖffnen(ByVal Dateiname As String)
         For Each Zeile As String In IO.File.ReadAllLines(Dateiname)
             Dim Teile() As String = Zeile.Split("="c)
             If Teile.Length = 2 AndAlso Array.IndexOf(SOListe, CInt(Val(Teile(0)))) >= 0 Then

@@ -328,7 +328,7 @@ Fehler:
                     SOBefehl(CInt(Teile(1))) = ErsteZeile
                     If SOBefehlDireckt Then
                         txtEinzelSOLesen.Text = ErsteZeile
-                    ElseIf SOLesenAktiv Then
+                    Else
                         SOAnzeigen(CInt(Teile(1)))
                     End If
                 End If
