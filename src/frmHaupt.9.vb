@@ -395,7 +395,10 @@ Fehler:
     Private Sub ProgrammierFehler(ByVal Meldung As String)
         Dim Fehlerdialog As New frmProgrammierfehler
         Fehlerdialog.lblErrordiscription.Text = Meldung
-        If Fehlerdialog.ShowDialog(Me) = Windows.Forms.DialogResult.Yes Then ProgrammierAbbruch = True
+        If Fehlerdialog.ShowDialog(Me) = Windows.Forms.DialogResult.Yes Then
+            ProgrammierAbbruch = True
+            myBefehle.CmdProgrammierAbbruch()
+        End If
         Fehlerdialog.Dispose()
     End Sub
 #End Region
@@ -599,6 +602,8 @@ Fehler:
         numLokAdressePoM.Visible = PTGleis
         lblLokadressePoM.Visible = PTGleis
         numLokAdressePoM.Enabled = PTGleis
+        ' Die Länge des Loknamens folgt der Option wie in frmNeuerDatensatz.
+        If My.Settings.MultiMausKompatibel Then txtEinzelLokName.MaxLength = 5 Else txtEinzelLokName.MaxLength = 10
     End Sub
 #End Region
 
