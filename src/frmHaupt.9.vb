@@ -597,8 +597,8 @@ Fehler:
     ''' </summary>
     Sub AktualisierungSettingsGleis()
         PTGleis = My.Settings.Gleistyp
-        LabelPOM.Visible = PTGleis
-        LabelPOM1.Visible = PTGleis
+        If PTGleis Then LabelPOM.Text = "Hauptgleis (PoM)" Else LabelPOM.Text = "Programmiergleis"
+        LabelPOM1.Text = LabelPOM.Text
         numLokAdressePoM.Visible = PTGleis
         lblLokadressePoM.Visible = PTGleis
         numLokAdressePoM.Enabled = PTGleis

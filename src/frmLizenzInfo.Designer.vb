@@ -24,13 +24,14 @@ Partial Class frmLizenzInfo
         Me.txtHinweise.Multiline = True
         Me.txtHinweise.ReadOnly = True
         Me.txtHinweise.Name = "txtHinweise"
-        Me.txtHinweise.Size = New System.Drawing.Size(300, 70)
+        Me.txtHinweise.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.txtHinweise.Size = New System.Drawing.Size(420, 150)
         Me.txtHinweise.TabIndex = 0
         '
         'btnOK
         '
         Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnOK.Location = New System.Drawing.Point(226, 94)
+        Me.btnOK.Location = New System.Drawing.Point(346, 174)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(90, 29)
         Me.btnOK.TabIndex = 1
@@ -40,7 +41,7 @@ Partial Class frmLizenzInfo
         '
         Me.AcceptButton = Me.btnOK
         Me.CancelButton = Me.btnOK
-        Me.ClientSize = New System.Drawing.Size(332, 136)
+        Me.ClientSize = New System.Drawing.Size(452, 216)
         Me.Controls.Add(Me.txtHinweise)
         Me.Controls.Add(Me.btnOK)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog

@@ -142,6 +142,7 @@ Public Class DecoderTests
                            f.TabControl1.SelectedTab = f.tabProgrammieren
                            f.AktualisierungSettingsGleis()
                            Assert.True(f.numLokAdressePoM.Visible)
+                           Assert.Equal("Hauptgleis (PoM)", f.LabelPOM.Text)
                            f.numLokAdressePoM.Value = 5
                            f.nudDecoderAdresse.Value = 3
                            f.nudDecoderWert.Value = 9
