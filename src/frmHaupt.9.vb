@@ -4,7 +4,6 @@ Partial Public Class frmHaupt
     Inherits System.Windows.Forms.Form
 
     Private Const P50XaEnde As Byte = 93     ' "]" schliesst jede P50Xa- Antwort ab
-    Private LetzterP50XaBefehl As String
 
     Public Sub New()
         InitializeComponent()
@@ -196,8 +195,7 @@ Partial Public Class frmHaupt
         P50Xa_Protokoll = (SendefachBefehl(Fach) = "P50Xa")
         If P50Xa_Protokoll Then
             Sendung = SendefachDatenstring(Fach)
-            LetzterP50XaBefehl = Sendung.Trim.Split(" "c)(0).ToUpper
-            If LetzterP50XaBefehl = "XPT" Then Programmiermodus = False
+            If Sendung.StartsWith("XPT ") Then Programmiermodus = False
             Port.Write(Sendung)
         Else
             Dim Länge As Integer = SendefachP50XbLänge(Fach)
@@ -295,7 +293,7 @@ Fehler:
         Dim Teile() As String = Sendung.Trim.Split(New Char() {" "c, ","c}, StringSplitOptions.RemoveEmptyEntries)
         txtEmpfangen.Text = Text
 
-        Select Case LetzterP50XaBefehl
+        Select Case Teile(0).ToUpper
             Case "XV"
                 SSVersionZentrale.Text = ErsteZeile
             Case "XY"

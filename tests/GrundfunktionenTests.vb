@@ -1,13 +1,5 @@
 Public Class GrundfunktionenTests
 
-    ''' <summary>Sends a P50Xa command through the direct field and returns the station's answer.</summary>
-    Private Function Direkt(ByVal f As frmHaupt, ByVal Befehl As String) As String
-        f.txtSenden.Text = Befehl
-        f.btnSenden.PerformClick()
-        Leerlauf()
-        Return f.txtEmpfangen.Text
-    End Function
-
     <Fact>
     Public Sub StopUndGoSetzenZustandUndFarben()
         Ausfuehren(Sub()

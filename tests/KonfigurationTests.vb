@@ -1,14 +1,5 @@
 Public Class KonfigurationTests
 
-    Private Function Direkt(ByVal f As frmHaupt, ByVal Befehl As String) As String
-        f.TabControl1.SelectedIndex = 0
-        f.txtSenden.Text = Befehl
-        f.btnSenden.PerformClick()
-        Leerlauf()
-        f.TabControl1.SelectedTab = f.tabKonfiguration
-        Return f.txtEmpfangen.Text
-    End Function
-
     Private Function Konfiguration() As frmHaupt
         Dim f As frmHaupt = Verbunden()
         f.TabControl1.SelectedTab = f.tabKonfiguration

@@ -59,6 +59,17 @@ Public Module Oberflaeche
         Assert.True(Warten(Function() Not f.Busy AndAlso f.SendefachStatus(f.LeseIndexZähler) <> 1), "Sendefach läuft nicht leer")
     End Sub
 
+    ''' <summary>Sends a P50Xa command through the direct field and returns the station's answer.</summary>
+    Public Function Direkt(ByVal f As frmHaupt, ByVal Befehl As String) As String
+        Dim Reiter As TabPage = f.TabControl1.SelectedTab
+        f.TabControl1.SelectedIndex = 0
+        f.txtSenden.Text = Befehl
+        f.btnSenden.PerformClick()
+        Leerlauf()
+        f.TabControl1.SelectedTab = Reiter
+        Return f.txtEmpfangen.Text
+    End Function
+
     Public Function Verbunden() As frmHaupt
         Dim f As frmHaupt = Haupt()
         If Not f.Port.IsOpen Then
