@@ -4,7 +4,7 @@ Partial Public Class frmHaupt
     ''' <summary>
     ''' Die SOs, die der Reiter Konfiguration Zentrale zeigt.
     ''' </summary>
-    Private ReadOnly SOListe() As Integer = {1, 2, 5, 6, 7, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 24, 25, 26, 29, 30, 31, 32, 34, 35, 36, 37}
+    Private ReadOnly SOListe() As Integer = {1, 2, 3, 5, 6, 7, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 24, 25, 26, 29, 30, 31, 32, 34, 35, 36, 37}
 
 #Region "Konfiguration Zentrale (SO)"
     ''' <summary>
@@ -14,6 +14,7 @@ Partial Public Class frmHaupt
         Select Case SO
             Case 1 : Return grbSOBauderate
             Case 2 : Return txtSOFormatLokdatenbank
+            Case 3 : Return txtSOSerienNummer
             Case 5 : Return txtSOVersion
             Case 6 : Return numSOCTSUsage
             Case 7 : Return chkSOS88EinlesenDerModule
@@ -106,7 +107,7 @@ Partial Public Class frmHaupt
             Case 2
                 txtSOFormatLokdatenbank.Text = SOBefehl(SO)
                 txtSOVersionErweitert.Text = SOBefehl(SO)
-            Case 5 : txtSOVersion.Text = SOBefehl(SO)
+            Case 3, 5 : SOSteuerelement(SO).Text = SOBefehl(SO)
             Case 7
                 chkSOS88EinlesenDerModule.Checked = (Wert And 1) <> 0
                 chkSOWeichenRückmeldung.Checked = (Wert And 2) <> 0
@@ -291,6 +292,11 @@ Partial Public Class frmHaupt
     End Sub
     Private Sub numSummenAnzahlDerMeldebits_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numSummenAnzahlDerMeldebits.ValueChanged
         SOWertSpeichern(numSummenAnzahlDerMeldebits, 32)
+    End Sub
+    Private Sub txtSOSerienNummer_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSOSerienNummer.TextChanged
+        On Error Resume Next
+        SOBefehl(3) = txtSOSerienNummer.Text
+        Call BitMusterSchreiben("3", False)
     End Sub
 #End Region
 

@@ -118,6 +118,11 @@ Partial Public Class frmHaupt
         Call BitMusterSchreiben("5", False)
     End Sub
 	
+    Private Sub txtSOSerienNummer_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtSOSerienNummer.MouseMove
+        On Error Resume Next
+        Call BitMusterSchreiben("3", False)
+    End Sub
+	
     Private Sub txtSOVersionErweitert_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtSOVersionErweitert.MouseMove
         On Error Resume Next
         Call BitMusterSchreiben("2", True)

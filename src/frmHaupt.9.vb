@@ -82,11 +82,14 @@ Partial Public Class frmHaupt
 
     ''' <summary>
     ''' Öffnet den gewählten Port mit 19200 Baud, 8N2 und RTS/CTS und wartet, bis die Zentrale auf
-    ''' "XV" antwortet (höchstens tmrTimeOutZentrale). Versuche: so oft wie angegeben.
+    ''' "XV" antwortet (höchstens tmrTimeOutZentrale). Versuche: so oft wie angegeben, alle zusammen
+    ''' höchstens tmrTimeOutSS.
     ''' </summary>
     Function InitRS232(ByVal Versuche As Integer) As Boolean
         On Error Resume Next
         If cboPorts.SelectedItem Is Nothing Then Return False
+        SSInitAbbruch = False
+        tmrTimeOutSS.Enabled = True
         If Port.IsOpen Then Port.Close()
         Port.PortName = cboPorts.SelectedItem.ToString
         Port.BaudRate = 19200
@@ -97,7 +100,7 @@ Partial Public Class frmHaupt
         Port.WriteTimeout = 2000
         Err.Clear()
         Port.Open()
-        If Err.Number <> 0 Or Not Port.IsOpen Then Return False
+        If Err.Number <> 0 Or Not Port.IsOpen Then tmrTimeOutSS.Enabled = False : Return False
         Port.DiscardInBuffer()
 
         For Versuch As Integer = 1 To Versuche
@@ -106,13 +109,15 @@ Partial Public Class frmHaupt
             Port.Write("XV" & Convert.ToChar(13))
             tmrTimeOutZentrale.Enabled = True
             P50Xa_Protokoll = True
-            Do While Not ZentraleAbbruch And Not AntwortVollständig()
+            Do While Not ZentraleAbbruch And Not SSInitAbbruch And Not AntwortVollständig()
                 EmpfangLesen()
                 Application.DoEvents()
                 Threading.Thread.Sleep(5)
             Loop
             tmrTimeOutZentrale.Enabled = False
+            If SSInitAbbruch Then Exit For
             If Not ZentraleAbbruch Then
+                tmrTimeOutSS.Enabled = False
                 ssStatusSS.Text = "Schnittstelle " & Port.PortName & " geöffnet"
                 ssStatusSS.BackColor = Color.LightGreen
                 tsmTrennen.Enabled = True
@@ -123,9 +128,18 @@ Partial Public Class frmHaupt
                 Return True
             End If
         Next
+        tmrTimeOutSS.Enabled = False
         Port.Close()
         Return False
     End Function
+
+    ''' <summary>
+    ''' Die Einrichtung der Schnittstelle dauert zu lange: InitRS232 gibt auf.
+    ''' </summary>
+    Private Sub tmrTimeOutSS_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimeOutSS.Tick
+        tmrTimeOutSS.Enabled = False
+        SSInitAbbruch = True
+    End Sub
 
     Private Sub tmrTimeOutZentrale_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrTimeOutZentrale.Tick
         tmrTimeOutZentrale.Enabled = False
@@ -595,7 +609,7 @@ Fehler:
     ''' </summary>
     Sub AktualisierungSettingsGleis()
         PTGleis = My.Settings.Gleistyp
-        If PTGleis Then LabelPOM.Text = "Hauptgleis (PoM)" Else LabelPOM.Text = "Programmiergleis"
+        If PTGleis Then LabelPOM.Text = "Hauptgleis" Else LabelPOM.Text = "Programmiergleis"
         LabelPOM1.Text = LabelPOM.Text
         numLokAdressePoM.Visible = PTGleis
         lblLokadressePoM.Visible = PTGleis

@@ -11,7 +11,7 @@ root=$(dirname "$here")
 mode=${1:-all}
 cd "$here"
 [ ptymodem.so -nt ptymodem.c ] || gcc -shared -fPIC -O2 -o ptymodem.so ptymodem.c -ldl
-[ -f station/bin/Debug/Station.exe ] || dotnet build -nologo -v q station/Station.vbproj >/dev/null
+[ station/bin/Debug/Station.exe -nt station/Station.vb ] || dotnet build -nologo -v q station/Station.vbproj >/dev/null
 [ -f s88.txt ] || printf '1: \n' > s88.txt
 
 pkill -f "socat .*ttyUSB0" 2>/dev/null || true
@@ -24,7 +24,7 @@ for i in $(seq 50); do [ -e /dev/ttyUSB0 ] && break; sleep 0.1; done
 bash -c 'exec -a ttyUSB0-holder sleep infinity' 3<>/dev/ttyUSB0 >/dev/null 2>&1 &
 [ "$mode" = "station" ] && exit 0
 
-[ -f "$root/src/bin/Debug/galvoMex.exe" ] || dotnet build -nologo -v q "$root/src/galvoMex.vbproj" >/dev/null
+dotnet build -nologo -v q "$root/src/galvoMex.vbproj" >/dev/null
 export PATH="$here/bin:$PATH" MONO_IOMAP=all LD_PRELOAD="$here/ptymodem.so"
 cd "$root/src/bin/Debug"
 if [ -z "$DISPLAY" ]; then exec xvfb-run -a -s "-screen 0 1400x1000x24" mono galvoMex.exe; fi

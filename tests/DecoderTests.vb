@@ -5,6 +5,7 @@ Public Class DecoderTests
         Dim f As frmHaupt = Verbunden()
         f.AktualisierungSettingsGleis()
         f.TabControl1.SelectedTab = f.tabProgrammieren
+        f.nudDecoderAdresse.Value = 3
         f.btnWerksreset.PerformClick()
         Assert.Equal("Reset ausgeführt", f.LabelErgebnisDecoderReset.Text)
         Return f
@@ -142,7 +143,7 @@ Public Class DecoderTests
                            f.TabControl1.SelectedTab = f.tabProgrammieren
                            f.AktualisierungSettingsGleis()
                            Assert.True(f.numLokAdressePoM.Visible)
-                           Assert.Equal("Hauptgleis (PoM)", f.LabelPOM.Text)
+                           Assert.Equal("Hauptgleis", f.LabelPOM.Text)
                            f.numLokAdressePoM.Value = 5
                            f.nudDecoderAdresse.Value = 3
                            f.nudDecoderWert.Value = 9

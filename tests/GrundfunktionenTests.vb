@@ -45,6 +45,8 @@ Public Class GrundfunktionenTests
                        f.btnReglerVorwärts.PerformClick()
                        f.btnReglerLicht.PerformClick()
                        f.btnReglerF2.PerformClick()
+                       ' tmrZyklus (500 ms) may still send the speed; let it, before the next test reads answers.
+                       Warten(Function() False, 1100)
                        Leerlauf()
                    End Sub)
     End Sub

@@ -15,19 +15,24 @@ Public Class KonfigurationTests
                        Direkt(f, "SO 1 3")
                        Direkt(f, "SO 13 2")
                        Direkt(f, "SO 25 0")
+                       Direkt(f, "SO 3 17")
                        f.btnSOAllesLesen.PerformClick()
                        Leerlauf()
                        Assert.True(f.rtoBaud19200.Checked)
                        Assert.Equal(2D, f.numSOWeichenwiederhohlung.Value)
                        Assert.Equal("102", f.txtSOVersion.Text)
+                       Assert.Equal("17", f.txtSOSerienNummer.Text)
                        Assert.Equal(CDec(Val(Direkt(f, "SO 34")) * 5), f.numAbschaltzeitHauptgleis.Value)
 
                        f.rtoBaud9600.Checked = True
                        f.numSOWeichenwiederhohlung.Value = 5
                        f.chkSOBiDiCutout.Checked = True
+                       f.txtSOSerienNummer.Text = "7"
+                       Assert.Equal("Seriennummer", f.lblMusterSOName.Text)
                        f.btnSOAllesSchreiben.PerformClick()
                        Leerlauf()
                        Assert.Equal("2", Direkt(f, "SO 1"))
+                       Assert.Equal("7", Direkt(f, "SO 3"))
                        Assert.Equal("5", Direkt(f, "SO 13"))
                        Assert.Equal("1", Direkt(f, "SO 25"))
 
@@ -94,11 +99,14 @@ Public Class KonfigurationTests
                        Dim f As frmHaupt = Konfiguration()
                        f.numSOWeichenwiederhohlung.Value = 7
                        f.rtoSODCCFormat128.Checked = True
+                       f.txtSOSerienNummer.Text = "7"
                        Dim Datei As String = IO.Path.GetTempFileName()
                        f.KonfigurationSpeichern(Datei)
                        f.numSOWeichenwiederhohlung.Value = 1
                        f.rtoSODCCFormat14.Checked = True
+                       f.txtSOSerienNummer.Text = "1"
                        f.KonfigurationÖffnen(Datei)
+                       Assert.Equal("7", f.txtSOSerienNummer.Text)
                        Assert.Equal(7D, f.numSOWeichenwiederhohlung.Value)
                        Assert.True(f.rtoSODCCFormat128.Checked)
                    End Sub)

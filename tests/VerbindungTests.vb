@@ -24,6 +24,14 @@ Public Class VerbindungTests
                        Assert.False(f.Port.IsOpen)
                        Assert.Equal("Schnittstelle nicht geöffnet", f.ssStatusSS.Text)
                        Assert.False(f.btnTestGO.Enabled)
+                       ' Die Einrichtung als Ganzes gibt nach tmrTimeOutSS auf, ohne weiteren Versuch.
+                       f.tmrTimeOutSS.Interval = 1000
+                       Dim Beginn As Integer = Environment.TickCount
+                       f.tsmVerbinden.PerformClick()
+                       Dim Dauer As Integer = Environment.TickCount - Beginn
+                       f.tmrTimeOutSS.Interval = 45000
+                       Assert.InRange(Dauer, 0, 5000)
+                       Assert.False(f.Port.IsOpen)
                        f.cboPorts.SelectedItem = "/dev/ttyUSB0"
                    End Sub)
     End Sub

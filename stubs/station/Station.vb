@@ -23,6 +23,7 @@
 '     XPD a, cv, v             -> "Ok" | "Error: ..."   (programming on the main, loco a)
 '     XSO n                    -> "<value>" | "Error: ..."
 '     XSO n v                  -> "Ok" | "Error: ..."
+'       (SO 3 is the station's serial number)
 '     X@@                      -> "Ok"  (restart; the SO table is kept)
 '     anything else            -> "Error: unbekannter Befehl"
 '   P50Xb: 0x58, command byte (>= 0x80), data. 0x98 m (S88 module m) -> 0x00, contacts 1-8,
@@ -56,7 +57,7 @@ Module Station
             Return 0
         End If
         If Args.Length >= 1 Then S88Datei = Args(0)
-        Dim Werte() As Integer = {1, 3, 2, 3, 5, 102, 6, 0, 7, 1, 9, 2, 10, 0, 11, 0, 12, 0, 13, 2, 14, 20, 15, 0, 16, 0, 17, 0, _
+        Dim Werte() As Integer = {1, 3, 2, 3, 3, 17, 5, 102, 6, 0, 7, 1, 9, 2, 10, 0, 11, 0, 12, 0, 13, 2, 14, 20, 15, 0, 16, 0, 17, 0, _
                                   18, 15, 19, 5, 20, 2, 21, 2, 22, 2, 24, 1, 25, 0, 26, 0, 29, 0, 30, 4, 31, 0, 32, 16, 34, 20, 35, 40, 36, 0, 37, 10}
         For i As Integer = 0 To Werte.Length - 1 Step 2
             SO(Werte(i)) = Werte(i + 1)
