@@ -24,7 +24,7 @@ Public Class VerbindungTests
                        Assert.False(f.Port.IsOpen)
                        Assert.Equal("Schnittstelle nicht geöffnet", f.ssStatusSS.Text)
                        Assert.False(f.btnTestGO.Enabled)
-                       ' Die Einrichtung als Ganzes gibt nach tmrTimeOutSS auf, ohne weiteren Versuch.
+                       ' The whole set-up gives up when tmrTimeOutSS runs out, with no further try.
                        f.tmrTimeOutSS.Interval = 1000
                        Dim Beginn As Integer = Environment.TickCount
                        f.tsmVerbinden.PerformClick()
