@@ -598,9 +598,8 @@ Public Class clsLokDaten
     ''' <returns></returns>
     ''' <remarks></remarks>
     Private Function LokDatensatzVergleicher(ByVal x As clsDecoderXML_Daten, ByVal y As clsDecoderXML_Daten) As Integer
-        ' Any exception makes this return -1. When x's key is Nothing, CompareTo throws and x
-        ' is placed first. When only y's key is Nothing, String.CompareTo returns 1 without
-        ' throwing, so the record with the missing key again sorts first.
+        ' Any exception makes this return -1. String.Compare places a record whose key is
+        ' Nothing first, and two such records count as equal.
         Try
             ' Keys are compared as strings under the current culture, not as numbers.
             ' Addresses "9", "10" and "100" sort as "10", "100", "9". A criterion not listed
@@ -608,9 +607,9 @@ Public Class clsLokDaten
             ' counts as equal.
             Select Case myLokSortierenNach
                 Case LokDatenSortierenNach.Basisadresse
-                    Return x.Basisadresse.CompareTo(y.Basisadresse)
+                    Return String.Compare(x.Basisadresse, y.Basisadresse)
                 Case LokDatenSortierenNach.Lokname
-                    Return x.Lokname.CompareTo(y.Lokname)
+                    Return String.Compare(x.Lokname, y.Lokname)
             End Select
         Catch ex As Exception
             Return -1

@@ -53,10 +53,6 @@ Public Class frmBootlader
 
         Process = Process.Start(ProcessInfo)
 
-        ' WaitForExit(Timeout) only limits this wait. The read loop below runs until the script
-        ' closes its output, so the call can take longer than Timeout.
-        Process.WaitForExit(Timeout)
-
         Dim tr As IO.StreamReader = Process.StandardOutput
 
         Dim sb As New System.Text.StringBuilder("")
@@ -71,6 +67,10 @@ Public Class frmBootlader
             intRet = tr.Read()
 
         Loop
+
+        ' The output is read to its end first, so a full pipe never holds the script up. The read
+        ' loop runs until the script closes its output; Timeout then limits the wait for its exit.
+        Process.WaitForExit(Timeout)
 
         ExitCode = Process.ExitCode
 

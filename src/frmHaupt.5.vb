@@ -467,6 +467,7 @@ Partial Public Class frmHaupt
 
         ' Programmierindex is set before each command, and the loop waits until it is back at 0.
         ' Every CV read and write in this file follows that pattern.
+        Me.txtConfigDaten.Clear()
         Programmierindex = 29
         myBefehle.CmdCVLesen("29")
         Do While Programmierindex <> 0
@@ -477,7 +478,8 @@ Partial Public Class frmHaupt
 
 
         ' The CV29 value is taken from txtConfigDaten, so the read above must have filled that
-        ' box. Under On Error Resume Next a failed conversion does not stop the method.
+        ' box. A failed read leaves it empty, and then no further CV is requested.
+        If Not IsNumeric(Me.txtConfigDaten.Text) Then Exit Sub
         If (CInt(Me.txtConfigDaten.Text) And 32) <> 0 Then
             Programmierindex = 17
             myBefehle.CmdCVLesen("17")
@@ -486,8 +488,9 @@ Partial Public Class frmHaupt
             Loop
             If ProgrammierAbbruch = True Then Exit Sub
 
-            If CV17Daten < 192 And CV17Daten >= 232 Then
+            If CV17Daten < 192 Or CV17Daten >= 232 Then
                 Me.txtBasisadresse.Text = "ErrCV17"
+                Exit Sub
             Else
                 ' Example: CV17 = 195 and CV18 = 232 give (195 - 192) * 256 + 232 = 1000.
                 Basisadresse = (CV17Daten - 192) * 256
@@ -537,12 +540,15 @@ Partial Public Class frmHaupt
 
 
             If My.Settings.Gleistyp = False Then
+                Me.txtConfigDaten.Clear()
                 Programmierindex = 29
                 myBefehle.CmdCVLesen("29")
                 Do While Programmierindex <> 0
                     Application.DoEvents()
                 Loop
                 If ProgrammierAbbruch = True Then Exit Sub
+                ' Without a CV29 value the address form is unknown, so nothing is written.
+                If Not IsNumeric(Me.txtConfigDaten.Text) Then Exit Sub
 
                 If (CInt(Me.txtConfigDaten.Text) And 32) <> 0 Then
 

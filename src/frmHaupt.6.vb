@@ -16,8 +16,8 @@ Partial Public Class frmHaupt
         myBefehle.CmdCVLesen(8)
 
         ' The wait ends only when Programmierindex is back to 0, and nothing in this method clears
-        ' it. DoEvents keeps the form responsive, so other handlers, including these commands, can
-        ' run during the wait.
+        ' it. DoEvents keeps the form responsive during the wait; the programming buttons do
+        ' nothing while Programmierindex is not 0.
         Do While Programmierindex <> 0
             System.Windows.Forms.Application.DoEvents()
         Loop
@@ -128,7 +128,7 @@ Partial Public Class frmHaupt
 
         ElseIf Me.nudDecoderAdresse.Value = 52 Then
 
-            Me.LabelConfigDecoder.Text = "KP Lastregelparameter"
+            Me.LabelConfigDecoder.Text = "KD Lastregelparameter"
 
         Else
 

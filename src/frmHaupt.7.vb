@@ -583,6 +583,7 @@ Partial Public Class frmHaupt
         If Port.IsOpen = False Then
             Exit Sub
         End If
+        If Programmierindex <> 0 Then Exit Sub
         LokProgrammBegin()
         Dim c As Control
         Dim c2 As TextBox
@@ -611,6 +612,7 @@ Partial Public Class frmHaupt
         If Port.IsOpen = False Then
             Exit Sub
         End If
+        If Programmierindex <> 0 Then Exit Sub
         LokProgrammBegin()
         For Each c In gbFahrstufen.Controls
             If TypeOf c Is TextBox Then

@@ -56,6 +56,25 @@ Public Class DecoderTests
     End Sub
 
     <Fact>
+    Public Sub AdresseOhneGelesenenCV29WirdNichtGeschrieben()
+        Ausfuehren(Sub()
+                       Dim f As frmHaupt = Programmiergleis()
+                       f.txtConfigDaten.Clear()
+                       f.nudBasisadresse.Value = 1000
+                       ' A garbled line makes the station answer the CV29 read with an error; Weiter goes on.
+                       DialogBeantworten("btnWeiter")
+                       f.LokProgrammBegin()
+                       Leerlauf()
+                       f.Port.Write("XZ")
+                       f.CmdFormBasisadresseSchreiben()
+                       f.LokProgrammEnd()
+                       f.nudDecoderAdresse.Value = 17
+                       f.btnDecoderWertLesen.PerformClick()
+                       Assert.Equal("192", f.txtDecoderWert.Text)
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EinzelnerCVMitBits()
         Ausfuehren(Sub()
                        Dim f As frmHaupt = Programmiergleis()
@@ -100,6 +119,17 @@ Public Class DecoderTests
                        For i As Integer = 1 To 28
                            Assert.Equal((255 - i * 7).ToString, f.gbFahrstufen.Controls("txtFS" & i).Text)
                        Next
+
+                       ' While another read waits for its answer, both buttons do nothing.
+                       f.Programmierindex = 8
+                       Try
+                           f.btnFSAlleLesen.PerformClick()
+                           f.btnFSAlleSchreiben.PerformClick()
+                           Assert.Equal(8, f.Programmierindex)
+                           Assert.Equal((255 - 7).ToString, f.txtFS1.Text)
+                       Finally
+                           f.Programmierindex = 0
+                       End Try
                    End Sub)
     End Sub
 
@@ -124,6 +154,17 @@ Public Class DecoderTests
                        Dim Geladen As clsLokDaten = clsLokDaten.XmlLokDeserialize(Datei)
                        Assert.Equal("V 100", Geladen(0).Lokname)
                        Assert.Equal("253", Geladen(0).Fahrstufe28)
+
+                       ' Records without an address in the file sort first.
+                       Liste.Clear()
+                       For i As Integer = 0 To 19
+                           Liste.Add(New clsDecoderXML_Daten With {.Basisadresse = If(i = 0 Or i = 19, Nothing, (i + 10).ToString)})
+                       Next
+                       Liste.XMLLokSerialize(Datei)
+                       Geladen = clsLokDaten.XmlLokDeserialize(Datei)
+                       Geladen.LokSortieren(LokDatenSortierenNach.Basisadresse)
+                       Assert.Null(Geladen(1).Basisadresse)
+                       Assert.Equal("11", Geladen(2).Basisadresse)
 
                        f.lvwLokdaten.Items(0).Selected = True
                        Assert.Equal("BR 216", f.txtDecoderName.Text)
