@@ -130,7 +130,7 @@ Partial Public Class frmHaupt
     End Sub
 
     ''' <summary>
-    ''' Speichert den Wert eines Zahlenfeldes als SO, wie die Bearbeiter in frmHaupt.8.vb.
+    ''' Speichert den Wert eines Zahlenfeldes als SO, wie die Bearbeiter in frmHaupt.SOEreignisbearbeiter.vb.
     ''' </summary>
     Private Sub SOWertSpeichern(ByVal num As NumericUpDown, ByVal SO As Integer)
         On Error Resume Next
