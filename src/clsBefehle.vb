@@ -7,12 +7,12 @@ Option Strict Off
 ''' commands use "P50Xb" with SendefachDatenarray and a length.
 ''' </summary>
 Public Class clsBefehle
-    Function CmdLok(ByVal Lock As String, ByVal Speed As String, ByVal Licht As String, ByVal Dir As String, ByVal F1 As String, ByVal F2 As String, ByVal F3 As String, ByVal F4 As String) As Integer
+    Function CmdLok(ByVal Lokadresse As String, ByVal Speed As String, ByVal Licht As String, ByVal Dir As String, ByVal F1 As String, ByVal F2 As String, ByVal F3 As String, ByVal F4 As String) As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
         ' Parameters are inserted unchanged and the string ends with a carriage return (character
         ' 13). For example, CmdLok("3", "10", "1", "1", "0", "0", "0", "0") gives "XL 3 10 1 1 0 0
         ' 0 0".
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XL " & Lock & " " & Speed & " " & Licht & " " & Dir & " " & F1 & " " & F2 & " " & F3 & " " & F4 & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XL " & Lokadresse & " " & Speed & " " & Licht & " " & Dir & " " & F1 & " " & F2 & " " & F3 & " " & F4 & vbCr
         ' Status 1 marks the slot. It is set only after the command kind and its data are in
         ' place.
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
@@ -29,10 +29,10 @@ Public Class clsBefehle
         frmHaupt.Sendefach()
     End Function
 
-    Function CmdFunktionen(ByVal Lock As String, ByVal F1 As String, ByVal F2 As String, ByVal F3 As String, ByVal F4 As String, ByVal F5 As String, ByVal F6 As String, ByVal F7 As String, ByVal F8 As String) As Integer
+    Function CmdFunktionen(ByVal Lokadresse As String, ByVal F1 As String, ByVal F2 As String, ByVal F3 As String, ByVal F4 As String, ByVal F5 As String, ByVal F6 As String, ByVal F7 As String, ByVal F8 As String) As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
         ' The lock value is followed by eight function values, each separated by a single space.
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XF " & Lock & " " & F1 & " " & F2 & " " & F3 & " " & F4 & " " & F5 & " " & F6 & " " & F7 & " " & F8 & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XF " & Lokadresse & " " & F1 & " " & F2 & " " & F3 & " " & F4 & " " & F5 & " " & F6 & " " & F7 & " " & F8 & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -45,7 +45,7 @@ Public Class clsBefehle
     Function CmdWeiche(ByVal Adresse As String, ByVal Richtung As String, ByVal Status As String) As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
         ' For example, address 12, direction 1 and status 1 give "XT 12 1 1".
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XT " & Adresse & " " & Richtung & " " & Status & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XT " & Adresse & " " & Richtung & " " & Status & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -57,7 +57,7 @@ Public Class clsBefehle
 
     Function CmdStop() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XSTOP" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XSTOP" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -69,7 +69,7 @@ Public Class clsBefehle
 
     Function CmdGo() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XGO" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XGO" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -81,7 +81,7 @@ Public Class clsBefehle
 
     Function CmdHalt() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XHALT" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XHALT" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -91,11 +91,11 @@ Public Class clsBefehle
         frmHaupt.Sendefach()
     End Function
 
-    Function CmdDBSchreiben(ByVal Lock As String, ByVal SpeedSteps As String, ByVal Format As String, ByVal Name As String) As Integer
+    Function CmdDBSchreiben(ByVal Lokadresse As String, ByVal SpeedSteps As String, ByVal Format As String, ByVal Name As String) As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
         ' Fields are joined with single spaces, so a name that contains spaces reaches the
         ' controller as several fields.
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCADD " & Lock & " " & SpeedSteps & " " & Format & " " & Name & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCADD " & Lokadresse & " " & SpeedSteps & " " & Format & " " & Name & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -107,7 +107,7 @@ Public Class clsBefehle
 
     Function CmdLocClear() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCCLEAR" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCCLEAR" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -119,7 +119,7 @@ Public Class clsBefehle
 
     Function CmdMultimouse() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCXMT" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCXMT" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -137,7 +137,7 @@ Public Class clsBefehle
         ' The flag is set before the dump request is queued and Sendefach runs, so it is already
         ' on when the command is handed over.
         frmHaupt.DatenLesen = True
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCDUMP" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCDUMP" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -152,7 +152,7 @@ Public Class clsBefehle
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
         ' The fields come straight from the form controls. This string ends with a space before
         ' the carriage return, which CmdDBSchreiben does not add.
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCADD " & frmHaupt.nudEinzelLokAdresse.Value.ToString & " " & frmHaupt.cbEinzelSpeedSteps.Text & " " & frmHaupt.cbEinzelFormatLok.Text & " " & frmHaupt.txtEinzelLokName.Text & " " & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XLOCADD " & frmHaupt.nudEinzelLokAdresse.Value.ToString & " " & frmHaupt.cbEinzelSpeedSteps.Text & " " & frmHaupt.cbEinzelFormatLok.Text & " " & frmHaupt.txtEinzelLokName.Text & " " & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -176,9 +176,7 @@ Public Class clsBefehle
         frmHaupt.SendefachP50XbLänge(frmHaupt.SchreibIndexZähler) = 3
         frmHaupt.SendefachDatenarray(frmHaupt.SchreibIndexZähler, 0) = 88
         frmHaupt.SendefachDatenarray(frmHaupt.SchreibIndexZähler, 1) = 152
-        ' Hex and then "&H" parse back to the same number, so the byte equals the module number:
-        ' module 12 gives Hex "C", and &HC is 12.
-        frmHaupt.SendefachDatenarray(frmHaupt.SchreibIndexZähler, 2) = CByte(CInt("&H" & Hex(ModulNummer)))
+        frmHaupt.SendefachDatenarray(frmHaupt.SchreibIndexZähler, 2) = CByte(ModulNummer)
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         ' Binary commands do not use Datenstring. Fixed text replaces whatever a text command left
         ' in this slot on an earlier pass round the ring.
@@ -211,7 +209,7 @@ L0:
 
     Function CmdProgrammiermodusEin() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPT 1" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPT 1" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -223,7 +221,7 @@ L0:
 
     Function CmdProgrammiermodusAus() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPT 0" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPT 0" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -237,7 +235,7 @@ L0:
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
         ' The CV number is passed unchanged as text, so a value that is not a number is queued as
         ' it stands.
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPTRD " & CV & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPTRD " & CV & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -253,9 +251,9 @@ L0:
         ' comma-separated fields. For example, address 3, CV 29 and value 6 give "XPD 3, 29, 6".
         ' Otherwise only CV and value go out, as "XPTWD 29 6".
         If My.Settings.Gleistyp = True Then
-            frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPD " & frmHaupt.numLokAdressePoM.Value.ToString & ", " & CV & ", " & Wert & Convert.ToChar(13)
+            frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPD " & frmHaupt.numLokAdressePoM.Value.ToString & ", " & CV & ", " & Wert & vbCr
         Else
-            frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPTWD " & CV & " " & Wert & Convert.ToChar(13)
+            frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XPTWD " & CV & " " & Wert & vbCr
         End If
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
@@ -268,7 +266,7 @@ L0:
 
     Function CmdStatusabfrage() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XY" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XY" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -280,7 +278,7 @@ L0:
 
     Function CmdVersion() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XV" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XV" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -292,7 +290,7 @@ L0:
 
     Function CmdSOLesen(ByVal SO As String) As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XSO " & SO & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XSO " & SO & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -304,7 +302,7 @@ L0:
 
     Function CmdSOSchreiben(ByVal SO As String, ByVal Wert As String) As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XSO " & SO & " " & Wert & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XSO " & SO & " " & Wert & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0
@@ -316,7 +314,7 @@ L0:
 
     Function CmdNeuStart() As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "X@@" & Convert.ToChar(13)
+        frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "X@@" & vbCr
         frmHaupt.SendefachStatus(frmHaupt.SchreibIndexZähler) = 1
         If frmHaupt.SchreibIndexZähler >= 300 Then
             frmHaupt.SchreibIndexZähler = 0

@@ -106,7 +106,7 @@ Partial Public Class frmHaupt
         For Versuch As Integer = 1 To Versuche
             ZentraleAbbruch = False
             EmpfangZaehler = 0
-            Port.Write("XV" & Convert.ToChar(13))
+            Port.Write("XV" & vbCr)
             tmrTimeOutZentrale.Enabled = True
             P50Xa_Protokoll = True
             Do While Not ZentraleAbbruch And Not SSInitAbbruch And Not AntwortVollständig()
@@ -267,7 +267,7 @@ Fehler:
             SendefachP50XbLänge(SchreibIndexZähler) = Länge
             SendefachDatenstring(SchreibIndexZähler) = "gelöscht"
         Else
-            SendefachDatenstring(SchreibIndexZähler) = "X" & TextSenden & Convert.ToChar(13)
+            SendefachDatenstring(SchreibIndexZähler) = "X" & TextSenden & vbCr
         End If
         SendefachBefehl(SchreibIndexZähler) = Protokoll
         SendefachStatus(SchreibIndexZähler) = 1
@@ -299,7 +299,7 @@ Fehler:
     End Sub
 
     Private Sub AntwortP50Xa(ByVal Antwort As String)
-        Dim Zeilen() As String = Antwort.Split(New Char() {Convert.ToChar(13), Convert.ToChar(10)}, StringSplitOptions.RemoveEmptyEntries)
+        Dim Zeilen() As String = Antwort.Split(New Char() {ControlChars.Cr, ControlChars.Lf}, StringSplitOptions.RemoveEmptyEntries)
         Dim Text As String = String.Join(vbCrLf, Zeilen)
         Dim ErsteZeile As String = ""
         If Zeilen.Length > 0 Then ErsteZeile = Zeilen(0).Trim
