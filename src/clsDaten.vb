@@ -54,8 +54,8 @@ Public Class clsDaten
         myAktuellerDatensatz = adr
         idx = FindIndex(AddressOf Me.IndexFinder)
         If idx > -1 Then
-            Dim frmEditArticle As New frmNeuerDatensatz
-            newadr = frmEditArticle.DatensatzBearbeiten(adr)
+            Dim frmBearbeiten As New frmNeuerDatensatz
+            newadr = frmBearbeiten.DatensatzBearbeiten(adr)
             If Not newadr Is Nothing Then
                 Me(idx) = newadr
                 Return True

@@ -1,4 +1,3 @@
-Imports System.Xml
 Imports System.Xml.Serialization
 Imports System.IO
 
@@ -684,8 +683,8 @@ Public Class clsLokDaten
         myAktuellerLokDatensatz = adr
         idx = FindIndex(AddressOf Me.LokIndexFinder)
         If idx > -1 Then
-            Dim frmEditArticle As New frmNeuerLokDatensatz
-            newadr = frmEditArticle.LokDatensatzBearbeiten(adr)
+            Dim frmBearbeiten As New frmNeuerLokDatensatz
+            newadr = frmBearbeiten.LokDatensatzBearbeiten(adr)
             ' The dialog's result replaces the whole entry at the same index, so the list
             ' order is kept. Nothing from the dialog leaves the list unchanged, and the method
             ' returns False.
@@ -719,7 +718,6 @@ Public Class clsLokDaten
     ''' <param name="Dateiname"></param>
     ''' <remarks></remarks>
     Public Sub XMLLokSerialize(ByVal Dateiname As String)
-        Dim altadr As clsLokDaten = Me
         ' XmlSerializer writes only the records and their public read/write properties. The
         ' sort criterion and current-record fields of this list are not stored, so a loaded
         ' list starts with the default criterion.
@@ -727,7 +725,7 @@ Public Class clsLokDaten
         ' StreamWriter with only a path overwrites an existing file and writes UTF-8.
         Dim myWriter As System.IO.StreamWriter = New System.IO.StreamWriter(Dateiname)
 
-        mySerializer.Serialize(myWriter, altadr)
+        mySerializer.Serialize(myWriter, Me)
         myWriter.Flush()
         myWriter.Close()
     End Sub

@@ -42,8 +42,7 @@ Partial Public Class frmHaupt
         Me.btnBasisadresseSchreiben.Enabled = True
         For Each c As Control In gbLokProgrammierung.Controls
             If TypeOf c Is Button Then
-                Dim b As Button = c
-                b.Enabled = True
+                c.Enabled = True
             End If
         Next
         ' This runs after the buttons in gbLokProgrammierung are enabled and before their
@@ -52,8 +51,7 @@ Partial Public Class frmHaupt
         AktualisierungSettingsGleis()
         For Each c As Control In gbLokProgrammierung.Controls
             If TypeOf c Is NumericUpDown Then
-                Dim num As NumericUpDown = c
-                num.Enabled = True
+                c.Enabled = True
             End If
         Next
         Me.txtDecoderName.Enabled = True
@@ -84,15 +82,13 @@ Partial Public Class frmHaupt
 
         For Each c As Control In gbFahrstufen.Controls
             If TypeOf c Is VScrollBar Then
-                Dim v As VScrollBar = c
-                v.Enabled = True
+                c.Enabled = True
             End If
         Next
 
         For Each c As Control In gbFahrstufen.Controls
             If TypeOf c Is NumericUpDown Then
-                Dim num As NumericUpDown = c
-                num.Enabled = True
+                c.Enabled = True
             End If
         Next
 
@@ -229,14 +225,12 @@ Partial Public Class frmHaupt
 
         For Each c As Control In gbLokProgrammierung.Controls
             If TypeOf c Is Button Then
-                Dim b As Button = c
-                b.Enabled = False
+                c.Enabled = False
             End If
         Next
         For Each c As Control In gbLokProgrammierung.Controls
             If TypeOf c Is NumericUpDown Then
-                Dim num As NumericUpDown = c
-                num.Enabled = False
+                c.Enabled = False
             End If
         Next
 
@@ -270,15 +264,13 @@ Partial Public Class frmHaupt
 
         For Each c As Control In gbFahrstufen.Controls
             If TypeOf c Is VScrollBar Then
-                Dim v As VScrollBar = c
-                v.Enabled = False
+                c.Enabled = False
             End If
         Next
 
         For Each c As Control In gbFahrstufen.Controls
             If TypeOf c Is NumericUpDown Then
-                Dim num As NumericUpDown = c
-                num.Enabled = False
+                c.Enabled = False
             End If
         Next
 

@@ -586,15 +586,13 @@ Partial Public Class frmHaupt
         If Programmierindex <> 0 Then Exit Sub
         LokProgrammBegin()
         Dim c As Control
-        Dim c2 As TextBox
 
         ' Only direct children of the group box are visited, so text boxes inside nested
         ' containers keep their text. Because the boxes are cleared first, any box still empty
         ' after the read was not filled by this run.
         For Each c In gbFahrstufen.Controls
             If TypeOf c Is TextBox Then
-                c2 = CType(c, TextBox)
-                c2.Text = ""
+                c.Text = ""
             End If
         Next
         CmdFormFSAlleLesen()
@@ -603,11 +601,8 @@ Partial Public Class frmHaupt
     ''' <summary>
     ''' Writes all speed steps, then reads them all back in the same run.
     ''' </summary>
-    Private Sub btnFSAlleScheiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFSAlleSchreiben.Click
+    Private Sub btnFSAlleSchreiben_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFSAlleSchreiben.Click
         Dim c As Control
-        Dim c2 As TextBox
-        Dim c3 As Control
-        Dim c4 As NumericUpDown
         On Error Resume Next
         If Port.IsOpen = False Then
             Exit Sub
@@ -616,8 +611,7 @@ Partial Public Class frmHaupt
         LokProgrammBegin()
         For Each c In gbFahrstufen.Controls
             If TypeOf c Is TextBox Then
-                c2 = CType(c, TextBox)
-                c2.Text = ""
+                c.Text = ""
             End If
         Next
         CmdFormFSAlleSchreiben()
@@ -630,10 +624,9 @@ Partial Public Class frmHaupt
         CmdFormFSAlleLesen()
         ' The field colours are reset after the read-back even if that read-back was itself
         ' aborted, since its abort flag is not checked.
-        For Each c3 In gbFahrstufen.Controls
-            If TypeOf c3 Is NumericUpDown Then
-                c4 = CType(c3, NumericUpDown)
-                c4.BackColor = SystemColors.Window
+        For Each c In gbFahrstufen.Controls
+            If TypeOf c Is NumericUpDown Then
+                c.BackColor = SystemColors.Window
             End If
         Next
         LokProgrammEnd()

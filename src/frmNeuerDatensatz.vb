@@ -1,7 +1,7 @@
 Public Class frmNeuerDatensatz
 
     Private MultiMausKompatibelMerker As Boolean
-    Private myDatensatz As galvoMex.clsDatensatz
+    Private myDatensatz As clsDatensatz
     Private myLokadrCheckenProc As clsDaten.LokadresseCheckenDelegate
     Private myBearbeitDatensatz As clsDatensatz
 
@@ -61,28 +61,28 @@ Public Class frmNeuerDatensatz
 
         If String.IsNullOrEmpty(Me.nudLokadresse.Value.ToString) Then
             Me.ErrProv.SetError(Me.nudLokadresse, "Fehlende Eingabe!")
-            Fehler = Fehler Or True
+            Fehler = True
         ElseIf myLokadrCheckenProc IsNot Nothing Then
             ' A True result means the address is already in use.
             If myLokadrCheckenProc(Me.nudLokadresse.Value.ToString) Then
                 Me.ErrProv.SetError(Me.nudLokadresse, "Diese Lokadresse ist schon vorhanden!")
-                Fehler = Fehler Or True
+                Fehler = True
             End If
         End If
 
         If String.IsNullOrEmpty(Me.cbSpeedSteps.Text) Then
             Me.ErrProv.SetError(Me.cbSpeedSteps, "Fehlende Eingabe!")
-            Fehler = Fehler Or True
+            Fehler = True
         End If
 
         If String.IsNullOrEmpty(Me.cbFormatLok.Text) Then
             Me.ErrProv.SetError(Me.cbFormatLok, "Fehlende Eingabe!")
-            Fehler = Fehler Or True
+            Fehler = True
         End If
 
         If String.IsNullOrEmpty(Me.txtDatensatzLokName.Text) Then
             Me.ErrProv.SetError(Me.txtDatensatzLokName, "Fehlende Eingabe!")
-            Fehler = Fehler Or True
+            Fehler = True
         End If
 
         If Fehler Then
