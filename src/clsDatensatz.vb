@@ -1,10 +1,3 @@
-#Region "Imports"
-
-Imports System.Xml.Serialization
-
-
-#End Region
-
 ''' <summary>
 ''' Enum zum Festlegen des Sortierkriteriums
 ''' </summary>

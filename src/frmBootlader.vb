@@ -1,6 +1,4 @@
 Imports System.IO.Ports
-Imports System.Threading
-Imports System.Text
 ''' <summary>
 ''' Update dialog: runs one of four batch scripts against the chosen serial port and appends the
 ''' script's output to RichTextBox1.

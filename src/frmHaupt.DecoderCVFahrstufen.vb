@@ -178,26 +178,26 @@ Partial Public Class frmHaupt
         Dim Bit0 As String = ""
 
 
-        Dim BinzZahl As String
+        Dim BinZahl As String
         Dim cmdDecoderWert As Long
 
         ' Wert must hold numeric text; the implicit conversion to Long throws on anything else.
         cmdDecoderWert = Wert
 
-        BinzZahl = strDezToBin(cmdDecoderWert, 8)
+        BinZahl = strDezToBin(cmdDecoderWert, 8)
 
-        Bit7 = BinzZahl.Substring(7, 1)
-        Bit6 = BinzZahl.Substring(6, 1)
-        Bit5 = BinzZahl.Substring(5, 1)
-        Bit4 = BinzZahl.Substring(4, 1)
-        Bit3 = BinzZahl.Substring(3, 1)
-        Bit2 = BinzZahl.Substring(2, 1)
-        Bit1 = BinzZahl.Substring(1, 1)
-        Bit0 = BinzZahl.Substring(0, 1)
+        Bit0 = BinZahl.Substring(7, 1)
+        Bit1 = BinZahl.Substring(6, 1)
+        Bit2 = BinZahl.Substring(5, 1)
+        Bit3 = BinZahl.Substring(4, 1)
+        Bit4 = BinZahl.Substring(3, 1)
+        Bit5 = BinZahl.Substring(2, 1)
+        Bit6 = BinZahl.Substring(1, 1)
+        Bit7 = BinZahl.Substring(0, 1)
 
         ' Index 2 of the highest-bit-first string is the bit of weight 32. So 34 ("00100010")
         ' returns True and 31 ("00011111") returns False.
-        If Bit2 = "1" Then
+        If Bit5 = "1" Then
 
             Return True
         Else
@@ -233,27 +233,27 @@ Partial Public Class frmHaupt
 
         Dim Bin As String = strDezToBin(cmdDecoderWert, 8)
 
-        ' The string is highest bit first, so Bit7 receives the bit of value 1 and Bit0 the bit of
-        ' value 128. The names follow the string index, not the bit weight.
-        Bit7 = Bin.Substring(7, 1)
-        Bit6 = Bin.Substring(6, 1)
-        Bit5 = Bin.Substring(5, 1)
-        Bit4 = Bin.Substring(4, 1)
-        Bit3 = Bin.Substring(3, 1)
-        Bit2 = Bin.Substring(2, 1)
-        Bit1 = Bin.Substring(1, 1)
-        Bit0 = Bin.Substring(0, 1)
+        ' The string is highest bit first, so index 7 holds Bit0 (value 1) and index 0 holds Bit7
+        ' (value 128).
+        Bit0 = Bin.Substring(7, 1)
+        Bit1 = Bin.Substring(6, 1)
+        Bit2 = Bin.Substring(5, 1)
+        Bit3 = Bin.Substring(4, 1)
+        Bit4 = Bin.Substring(3, 1)
+        Bit5 = Bin.Substring(2, 1)
+        Bit6 = Bin.Substring(1, 1)
+        Bit7 = Bin.Substring(0, 1)
 
         ' So checkbox cbDecoderWertN shows the bit of weight 2^N, the same mapping
         ' LokProgrammBinaerToDezimal reads back. For 37 ("00100101") boxes 0, 2 and 5 are checked.
-        If Bit7 = "1" Then cbDecoderWert0.Checked = 1 Else cbDecoderWert0.Checked = 0
-        If Bit6 = "1" Then cbDecoderWert1.Checked = 1 Else cbDecoderWert1.Checked = 0
-        If Bit5 = "1" Then cbDecoderWert2.Checked = 1 Else cbDecoderWert2.Checked = 0
-        If Bit4 = "1" Then cbDecoderWert3.Checked = 1 Else cbDecoderWert3.Checked = 0
-        If Bit3 = "1" Then cbDecoderWert4.Checked = 1 Else cbDecoderWert4.Checked = 0
-        If Bit2 = "1" Then cbDecoderWert5.Checked = 1 Else cbDecoderWert5.Checked = 0
-        If Bit1 = "1" Then cbDecoderWert6.Checked = 1 Else cbDecoderWert6.Checked = 0
-        If Bit0 = "1" Then cbDecoderWert7.Checked = 1 Else cbDecoderWert7.Checked = 0
+        If Bit0 = "1" Then cbDecoderWert0.Checked = 1 Else cbDecoderWert0.Checked = 0
+        If Bit1 = "1" Then cbDecoderWert1.Checked = 1 Else cbDecoderWert1.Checked = 0
+        If Bit2 = "1" Then cbDecoderWert2.Checked = 1 Else cbDecoderWert2.Checked = 0
+        If Bit3 = "1" Then cbDecoderWert3.Checked = 1 Else cbDecoderWert3.Checked = 0
+        If Bit4 = "1" Then cbDecoderWert4.Checked = 1 Else cbDecoderWert4.Checked = 0
+        If Bit5 = "1" Then cbDecoderWert5.Checked = 1 Else cbDecoderWert5.Checked = 0
+        If Bit6 = "1" Then cbDecoderWert6.Checked = 1 Else cbDecoderWert6.Checked = 0
+        If Bit7 = "1" Then cbDecoderWert7.Checked = 1 Else cbDecoderWert7.Checked = 0
 
 
     End Function

@@ -1,9 +1,6 @@
 Option Strict Off
 Option Explicit On
-Imports System
-Imports System.Timers
 Imports System.IO.Ports
-Imports Microsoft.Win32
 
 Partial Public Class frmHaupt
 	Inherits System.Windows.Forms.Form

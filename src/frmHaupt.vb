@@ -1,5 +1,4 @@
 Imports System.IO.Ports
-Imports System.Threading
 Imports System.Text
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

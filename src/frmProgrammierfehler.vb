@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 Public Class frmProgrammierfehler
 
     Private Sub btnAbbrechen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAbbrechen.Click
