@@ -9,8 +9,8 @@ Option Strict Off
 Public Class clsBefehle
     Function CmdLok(ByVal Lokadresse As String, ByVal Speed As String, ByVal Licht As String, ByVal Dir As String, ByVal F1 As String, ByVal F2 As String, ByVal F3 As String, ByVal F4 As String) As Integer
         frmHaupt.SendefachBefehl(frmHaupt.SchreibIndexZähler) = "P50Xa"
-        ' Parameters are inserted unchanged and the string ends with a carriage return (character
-        ' 13). For example, CmdLok("3", "10", "1", "1", "0", "0", "0", "0") gives "XL 3 10 1 1 0 0
+        ' Parameters are inserted unchanged and the string ends with a carriage return (vbCr).
+        ' For example, CmdLok("3", "10", "1", "1", "0", "0", "0", "0") gives "XL 3 10 1 1 0 0
         ' 0 0".
         frmHaupt.SendefachDatenstring(frmHaupt.SchreibIndexZähler) = "XL " & Lokadresse & " " & Speed & " " & Licht & " " & Dir & " " & F1 & " " & F2 & " " & F3 & " " & F4 & vbCr
         ' Status 1 marks the slot. It is set only after the command kind and its data are in
